@@ -1,0 +1,50 @@
+Partial Class frmPlugin
+    Inherits DaikaHyoCalcPlugin.FormEx
+
+    Friend WithEvents UcGroupBox7 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbHighPressurePump As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents UcGroupBox8 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents UcPanelAutoFit2 As DaikaHyoCalcPlugin.ucPanelAutoFit
+    Friend WithEvents btnDownT2 As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents btnUpT2 As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents UcPanelAutoFit1 As DaikaHyoCalcPlugin.ucPanelAutoFit
+    Friend WithEvents btnDeleteT2 As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents btnAddT2 As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents numT2 As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents grdDoshitsuT2 As DaikaHyoCalcPlugin.ucGridEx
+    Friend WithEvents UcGroupBox12 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents numT4 As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents numGamma4 As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents numL2 As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents numK As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents numH As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents UcGroupBox6 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents UcPanelAutoFit3 As DaikaHyoCalcPlugin.ucPanelAutoFit
+    Friend WithEvents btnDownT3 As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents btnUpT3 As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents UcPanelAutoFit4 As DaikaHyoCalcPlugin.ucPanelAutoFit
+    Friend WithEvents btnDeleteT3 As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents btnAddT3 As DaikaHyoCalcPlugin.ucButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents numT3 As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents grdDoshitsuT3 As DaikaHyoCalcPlugin.ucGridEx
+    Friend WithEvents DstDoshitsuT3 As HighPressureInjection_DoublePipe.dstDoshitsu
+    Friend WithEvents DstDoshitsuT2 As HighPressureInjection_DoublePipe.dstDoshitsu
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents numGamma3 As DaikaHyoCalcPlugin.ucNumericEditBox
+    Friend WithEvents UcGroupBox14 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbAirCompressor As DaikaHyoCalcPlugin.ucComboBox
+    Friend WithEvents UcGroupBox18 As DaikaHyoCalcPlugin.ucGroupBox
+    Friend WithEvents cmbTrackCrane As DaikaHyoCalcPlugin.ucComboBox
+End Class
