@@ -4,10 +4,6 @@ Imports Xunit
 ''' <summary>DESIGN.md の各ジョブを、ホストが開くのと同じく frmPlugin を通して確かめる。</summary>
 Public Class JobTests
 
-    Private Shared Function Num(ByVal pBox As ucNumericEditBox) As Decimal
-        Return pBox.Value
-    End Function
-
     <Fact>
     Public Sub Job1_Open_ShowsLineItemsAndRestoresSavedValues()
         Dim wData As DataSet = SavedData("10", "1,1,2" & vbCrLf & "2,4,3" & vbCrLf, "1,13,2" & vbCrLf)
@@ -141,19 +137,16 @@ Public Class JobTests
     <Fact>
     Public Sub Job8_OK_SavesMatchesAndValues_AndOpeningAgainRestoresThem()
         Dim wData As DataSet = LoadSample()
-        Using wForm As frmPlugin = NewForm(wData)
-            WhenShown(Of frmPlugin)(Sub(f)
-                                        f.cmbSewayaku.SelectedItem = "土木一般世話役"
-                                        f.numL2.Text = "5"
-                                        NextPages(f, 3)
-                                        AddLayer(Of frmDoshitsuT2)(f.btnAddT2, 2, 1.5D)
-                                        AddLayer(Of frmDoshitsuT3)(f.btnAddT3, 21, 2D)
-                                        NextPages(f, 1)
-                                        f.btnOK.PerformClick()
-                                    End Sub)
-            Assert.Equal(DialogResult.OK, wForm.ShowDialog())
-        End Using
-        Dim wSaved = wData.Tables("SettingValue").Select().ToDictionary(Function(r) r("ItemName"), Function(r) r("Value"))
+        Assert.Equal(DialogResult.OK, ShowAndDo(wData, Sub(f)
+                                                       f.cmbSewayaku.SelectedItem = "土木一般世話役"
+                                                       f.numL2.Text = "5"
+                                                       NextPages(f, 3)
+                                                       AddLayer(Of frmDoshitsuT2)(f.btnAddT2, 2, 1.5D)
+                                                       AddLayer(Of frmDoshitsuT3)(f.btnAddT3, 21, 2D)
+                                                       NextPages(f, 1)
+                                                       f.btnOK.PerformClick()
+                                                   End Sub))
+        Dim wSaved = SavedValues(wData)
         Assert.Equal("5", wSaved("numL2"))
         Assert.Equal("1,2,1.5" & vbCrLf, wSaved("DoshitsuT2"))
         Assert.Equal("1,21,2" & vbCrLf, wSaved("DoshitsuT3"))
@@ -169,14 +162,11 @@ Public Class JobTests
     <Fact>
     Public Sub Job9_Cancel_ClosesAndSavesNothing()
         Dim wData As DataSet = LoadSample()
-        Using wForm As frmPlugin = NewForm(wData)
-            WhenShown(Of frmPlugin)(Sub(f)
-                                        f.cmbSewayaku.SelectedItem = "土木一般世話役"
-                                        f.numL2.Text = "5"
-                                        f.btnCancel.PerformClick()
-                                    End Sub)
-            Assert.Equal(DialogResult.Cancel, wForm.ShowDialog())
-        End Using
+        Assert.Equal(DialogResult.Cancel, ShowAndDo(wData, Sub(f)
+                                                       f.cmbSewayaku.SelectedItem = "土木一般世話役"
+                                                       f.numL2.Text = "5"
+                                                       f.btnCancel.PerformClick()
+                                                   End Sub))
         Assert.Equal(0, wData.Tables("SettingValue").Rows.Count)
         Assert.False(IO.File.Exists(MySQL_Server.PluginSettingFile))
     End Sub

@@ -4,10 +4,6 @@ Imports Xunit
 ''' <summary>ジョブが頼る規則: 土質ごとの係数、TN と N、数量の式、登録の書式と復元、行の移動と削除。</summary>
 Public Class RuleTests
 
-    Private Shared Function Num(ByVal pBox As ucNumericEditBox) As Decimal
-        Return pBox.Value
-    End Function
-
     <Fact>
     Public Sub T2_WeightsPerSoilCode_OtherCodesCountAsClay()
         Dim wT2 As String = "1,1,1" & vbCrLf & "2,2,2" & vbCrLf & "3,3,3" & vbCrLf & "4,4,4" & vbCrLf & "5,9,5" & vbCrLf
@@ -61,22 +57,19 @@ Public Class RuleTests
     <Fact>
     Public Sub OK_SavesCurrentRowsInSortIdOrder_AndTheyComeBackInThatOrder()
         Dim wData As DataSet = LoadSample()
-        Using wForm As frmPlugin = NewForm(wData)
-            WhenShown(Of frmPlugin)(Sub(f)
-                                        NextPages(f, 3)
-                                        For Each wCode In {1, 2, 3}
-                                            AddLayer(Of frmDoshitsuT2)(f.btnAddT2, wCode, wCode)
-                                        Next
-                                        SelectRow(f.grdDoshitsuT2, 1)
-                                        f.btnDeleteT2.PerformClick()
-                                        SelectRow(f.grdDoshitsuT2, 1)
-                                        f.btnUpT2.PerformClick()
-                                        NextPages(f, 1)
-                                        f.btnOK.PerformClick()
-                                    End Sub)
-            Assert.Equal(DialogResult.OK, wForm.ShowDialog())
-        End Using
-        Dim wSaved = wData.Tables("SettingValue").Select().ToDictionary(Function(r) r("ItemName"), Function(r) r("Value"))
+        Assert.Equal(DialogResult.OK, ShowAndDo(wData, Sub(f)
+                                                       NextPages(f, 3)
+                                                       For Each wCode In {1, 2, 3}
+                                                           AddLayer(Of frmDoshitsuT2)(f.btnAddT2, wCode, wCode)
+                                                       Next
+                                                       SelectRow(f.grdDoshitsuT2, 1)
+                                                       f.btnDeleteT2.PerformClick()
+                                                       SelectRow(f.grdDoshitsuT2, 1)
+                                                       f.btnUpT2.PerformClick()
+                                                       NextPages(f, 1)
+                                                       f.btnOK.PerformClick()
+                                                   End Sub))
+        Dim wSaved = SavedValues(wData)
         Assert.Equal("1,3,3" & vbCrLf & "3,1,1" & vbCrLf, wSaved("DoshitsuT2"))
         Using wAgain As frmPlugin = OpenForm(wData)
             Assert.Equal(New Object() {3, 1}, {Cell(wAgain.grdDoshitsuT2, 0, "Doshitsu"), Cell(wAgain.grdDoshitsuT2, 1, "Doshitsu")})

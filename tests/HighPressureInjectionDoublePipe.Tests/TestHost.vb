@@ -39,6 +39,19 @@ Friend Module TestHost
         Return wForm
     End Function
 
+    ''' <summary>ホストと同じく ShowDialog で開き、表示されたら pAction で操作する。</summary>
+    Friend Function ShowAndDo(ByVal pData As DataSet, ByVal pAction As Action(Of frmPlugin)) As DialogResult
+        Using wForm As frmPlugin = NewForm(pData)
+            WhenShown(Of frmPlugin)(pAction)
+            Return wForm.ShowDialog()
+        End Using
+    End Function
+
+    ''' <summary>SettingValue に記録された ItemName ごとの Value。</summary>
+    Friend Function SavedValues(ByVal pData As DataSet) As Dictionary(Of Object, Object)
+        Return pData.Tables("SettingValue").Select().ToDictionary(Function(r) r("ItemName"), Function(r) r("Value"))
+    End Function
+
     Friend Sub NextPages(ByVal pForm As frmPlugin, ByVal pCount As Integer)
         For i As Integer = 1 To pCount
             pForm.btnNext.PerformClick()
@@ -79,6 +92,10 @@ Friend Module TestHost
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
             .Invoke(pGrid, {New DataGridViewCellEventArgs(0, pIndex)})
     End Sub
+
+    Friend Function Num(ByVal pBox As ucNumericEditBox) As Decimal
+        Return pBox.Value
+    End Function
 
     Friend Function Cell(ByVal pGrid As ucGridEx, ByVal pIndex As Integer, ByVal pKey As String) As Object
         Return pGrid.GetRow(pIndex).Cells(pKey).Value
