@@ -389,6 +389,7 @@ Partial Public Class frmPlugin
             wRow.Length = wForm.numLength.Value
             DstDoshitsuT2.Doshitsu.Rows.Add(CType(wRow, DataRow))
         End If
+        wForm.Dispose()
         ' CalcT2 runs even when the dialog is cancelled, which only repeats the current result.
         CalcT2()
     End Sub

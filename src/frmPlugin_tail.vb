@@ -50,6 +50,7 @@ Partial Public Class frmPlugin
                 drF(0).Doshitsu = dlg.cmbDoshitsu.SelectedValue             '土質定数
                 drF(0).Length = dlg.numLength.Value                         '厚さ(m)
             End If
+            dlg.Dispose()
         End If
 
         '書計算(T2)
@@ -135,6 +136,7 @@ Partial Public Class frmPlugin
             DstDoshitsuT3.Doshitsu.Rows.Add(dr)
 
         End If
+        dlg.Dispose()
 
         '書計算(T3)
         CalcT3()
@@ -217,6 +219,7 @@ Partial Public Class frmPlugin
                 drF(0).Doshitsu = dlg.cmbDoshitsu.SelectedValue             '土質定数
                 drF(0).Length = dlg.numLength.Value                         '厚さ(m)
             End If
+            dlg.Dispose()
         End If
 
         '書計算(T3)
