@@ -140,7 +140,6 @@ Partial Public Class frmPlugin
 
         '書計算(T3)
         CalcT3()
-        ' CalcQN runs after CalcT3, so numT3 already holds the new total.
         CalcQN()
 
     End Sub
@@ -271,8 +270,6 @@ Partial Public Class frmPlugin
             ' every other code uses 16.
             Select Case grdDoshitsuT3.GetRow(i).Cells("Doshitsu").Value
                 Case 11 '杭径 2,000   砂質土    N<=10
-                    ' numGamma3 is read for each row, so T3 reflects its value at the moment
-                    ' CalcT3 runs.
                     t3 = t3 + ((38 + numGamma3.Value) * grdDoshitsuT3.GetRow(i).Cells("Length").Value)
                 Case 12 '杭径 1,800   砂質土 10<N<=20
                     t3 = t3 + ((38 + numGamma3.Value) * grdDoshitsuT3.GetRow(i).Cells("Length").Value)
