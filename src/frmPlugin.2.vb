@@ -46,7 +46,7 @@ Partial Public Class frmPlugin
                 Case "DoshitsuT2"
                     '土質条件の回復
                     For Each wLine As String In Split(wDR("Value"), vbCrLf)
-                        Dim wSplit() As String = wLine.Split(CChar(","))
+                        Dim wSplit() As String = wLine.Split(","c)
                         ' Lines that split into one field are skipped, such as the empty piece
                         ' after the final vbCrLf written by btnOK_Click. Fields are read by
                         ' position, so the saved order sortId, Doshitsu, Length must not change.
@@ -55,20 +55,20 @@ Partial Public Class frmPlugin
                             wRow.sortId = wSplit(0)
                             wRow.Doshitsu = wSplit(1)
                             wRow.Length = wSplit(2)
-                            DstDoshitsuT2.Doshitsu.Rows.Add(CType(wRow, DataRow))
+                            DstDoshitsuT2.Doshitsu.Rows.Add(wRow)
                         End If
                     Next
 
                 Case "DoshitsuT3"
                     '土質条件の回復
                     For Each wLine As String In Split(wDR("Value"), vbCrLf)
-                        Dim wSplit() As String = wLine.Split(CChar(","))
+                        Dim wSplit() As String = wLine.Split(","c)
                         If wSplit.Length > 1 Then
                             Dim wRow As dstDoshitsu.DoshitsuRow = CType(DstDoshitsuT3.Doshitsu.NewRow, dstDoshitsu.DoshitsuRow)
                             wRow.sortId = wSplit(0)
                             wRow.Doshitsu = wSplit(1)
                             wRow.Length = wSplit(2)
-                            DstDoshitsuT3.Doshitsu.Rows.Add(CType(wRow, DataRow))
+                            DstDoshitsuT3.Doshitsu.Rows.Add(wRow)
                         End If
                     Next
                 Case Else
@@ -174,14 +174,14 @@ Partial Public Class frmPlugin
             UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, 0)
 
         Else
-            Dim wKakuhan As Integer = 1
+            Dim wNinzu As Integer = 1
 
-            ' The base TN / H / 60 is multiplied by the crew count in wKakuhan. For example, TN =
+            ' The base TN / H / 60 is multiplied by the crew count in wNinzu. For example, TN =
             ' 120 and H = 2 give 120 / 2 / 60 = 1, then 1 * 1 = 1 foreman per unit, scaled by
             ' SekisanSuryo.
-            Dim wSuryo As Single = (numTN.Value / numH.Value / 60) * wKakuhan
+            Dim wSuryo As Single = (numTN.Value / numH.Value / 60) * wNinzu
 
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, wSuryo * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, wSuryo * SekisanSuryo / StdSuryo)
 
         End If
     End Sub
@@ -193,11 +193,11 @@ Partial Public Class frmPlugin
         Else
             ' The same base as the foreman, with 8 special workers: TN = 120 and H = 2 give 8 per
             ' unit.
-            Dim wKakuhan As Integer = 8
+            Dim wNinzu As Integer = 8
 
-            Dim wSuryo As Single = (numTN.Value / numH.Value / 60) * wKakuhan
+            Dim wSuryo As Single = (numTN.Value / numH.Value / 60) * wNinzu
 
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, wSuryo * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, wSuryo * SekisanSuryo / StdSuryo)
 
         End If
     End Sub
@@ -208,11 +208,11 @@ Partial Public Class frmPlugin
 
         Else
             ' The same base with 4 ordinary workers: TN = 120 and H = 2 give 4 per unit.
-            Dim wKakuhan As Integer = 4
+            Dim wNinzu As Integer = 4
 
-            Dim wSuryo As Single = (numTN.Value / numH.Value / 60) * wKakuhan
+            Dim wSuryo As Single = (numTN.Value / numH.Value / 60) * wNinzu
 
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, wSuryo * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, wSuryo * SekisanSuryo / StdSuryo)
 
         End If
     End Sub
@@ -223,7 +223,7 @@ Partial Public Class frmPlugin
         ' Material depends only on QN, so it needs no zero-H guard.
         Dim wQN As Single = numQN.Value
 
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbPouringMaterial.Text, wQN * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbPouringMaterial.Text, wQN * SekisanSuryo / StdSuryo)
 
     End Sub
 
@@ -232,12 +232,12 @@ Partial Public Class frmPlugin
             UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbDoublePipeMachine.Text, 0)
 
         Else
-            Dim wQN As Single
+            Dim wSuryo As Single
 
             ' Machines use the base without a crew factor, one unit per base amount.
-            wQN = (numTN.Value / numH.Value / 60)
+            wSuryo = (numTN.Value / numH.Value / 60)
 
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbDoublePipeMachine.Text, wQN * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbDoublePipeMachine.Text, wSuryo * SekisanSuryo / StdSuryo)
 
         End If
 
@@ -250,11 +250,11 @@ Partial Public Class frmPlugin
 
         Else
 
-            Dim wQN As Single
+            Dim wSuryo As Single
 
-            wQN = (numTN.Value / numH.Value / 60)
+            wSuryo = (numTN.Value / numH.Value / 60)
 
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbHighPressurePump.Text, wQN * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbHighPressurePump.Text, wSuryo * SekisanSuryo / StdSuryo)
 
         End If
 
@@ -267,11 +267,11 @@ Partial Public Class frmPlugin
         Else
 
 
-            Dim wQN As Single
+            Dim wSuryo As Single
 
-            wQN = numTN.Value / numH.Value / 60
+            wSuryo = numTN.Value / numH.Value / 60
 
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbAirCompressor.Text, wQN * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbAirCompressor.Text, wSuryo * SekisanSuryo / StdSuryo)
 
         End If
 
@@ -286,11 +286,11 @@ Partial Public Class frmPlugin
         Else
 
 
-            Dim wQN As Single
+            Dim wSuryo As Single
 
-            wQN = numTN.Value / numH.Value / 60
+            wSuryo = numTN.Value / numH.Value / 60
 
-            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTrackCrane.Text, wQN * SekisanSuryo / 1)
+            UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTrackCrane.Text, wSuryo * SekisanSuryo / StdSuryo)
 
         End If
 
@@ -306,7 +306,7 @@ Partial Public Class frmPlugin
     ''' Changing L2 starts a chain: T4 is recomputed, its ValueChanged recomputes TN, and TN's
     ''' ValueChanged recomputes N.
     ''' </summary>
-    Private Sub numL2_ValueChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numL2.ValueChanged
+    Private Sub numL2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numL2.ValueChanged
         CalcT4()
     End Sub
 
@@ -353,8 +353,7 @@ Partial Public Class frmPlugin
         RecordSettingValue(SettingValue, SettingValueRow, Plugin.PluginName, numL2.Name, numL2.Value, SekoItemID)
 
 
-        Dim wJoin As String
-        wJoin = Nothing
+        Dim wJoin As String = Nothing
         ' Select with a sort uses the current rows only, so rows marked deleted by btnDeleteT2 are
         ' left out of the saved text. Rows are written in sortId order, each as
         ' "sortId,Doshitsu,Length" ending in vbCrLf, the same layout the Load loop splits apart.
@@ -387,7 +386,7 @@ Partial Public Class frmPlugin
             wRow.sortId = modStdFunction.getNewID(DstDoshitsuT2.Doshitsu, DstDoshitsuT2.Doshitsu.sortIdColumn.ColumnName)
             wRow.Doshitsu = wForm.cmbDoshitsu.SelectedValue
             wRow.Length = wForm.numLength.Value
-            DstDoshitsuT2.Doshitsu.Rows.Add(CType(wRow, DataRow))
+            DstDoshitsuT2.Doshitsu.Rows.Add(wRow)
         End If
         wForm.Dispose()
         ' CalcT2 runs even when the dialog is cancelled, which only repeats the current result.
