@@ -104,8 +104,8 @@ Partial Public Class frmPlugin
             Case tabUntentanka.Name
                 tabStep.SelectedTab = tabCalc
             Case tabCalc.Name
-                tabStep.SelectedTab = tabShowGeid
-            Case tabShowGeid.Name
+                tabStep.SelectedTab = tabShowGrid
+            Case tabShowGrid.Name
         End Select
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class frmPlugin
                 btnOK.Enabled = False
                 btnBack.Enabled = True
                 btnNext.Enabled = True
-            Case tabShowGeid.Name
+            Case tabShowGrid.Name
                 lblStep5.ForeColor = SystemColors.ControlText
                 ' OK is enabled only on the last page, after CalcSekoSuryo has filled the
                 ' quantities.

@@ -110,7 +110,7 @@ Partial Class frmPlugin
     Me.Label22 = New System.Windows.Forms.Label
     Me.numTN = New DaikaHyoCalcPlugin.ucNumericEditBox
     Me.Label24 = New System.Windows.Forms.Label
-    Me.tabShowGeid = New Janus.Windows.UI.Tab.UITabPage
+    Me.tabShowGrid = New Janus.Windows.UI.Tab.UITabPage
     Me.UcGroupBox16 = New DaikaHyoCalcPlugin.ucGroupBox
     Me.grdSekoLineItem = New DaikaHyoCalcPlugin.ucGridEx
     Me.UiTabPage2 = New Janus.Windows.UI.Tab.UITabPage
@@ -180,7 +180,7 @@ Partial Class frmPlugin
     Me.UcGroupBox5.SuspendLayout()
     CType(Me.UcGroupBox4, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.UcGroupBox4.SuspendLayout()
-    Me.tabShowGeid.SuspendLayout()
+    Me.tabShowGrid.SuspendLayout()
     CType(Me.UcGroupBox16, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.UcGroupBox16.SuspendLayout()
     CType(Me.grdSekoLineItem, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -221,7 +221,7 @@ Partial Class frmPlugin
     Me.tabStep.Office2007ColorScheme = Janus.Windows.UI.Office2007ColorScheme.Black
     Me.tabStep.Size = New System.Drawing.Size(542, 589)
     Me.tabStep.TabIndex = 0
-    Me.tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGeid, Me.UiTabPage2})
+    Me.tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGrid, Me.UiTabPage2})
     Me.tabStep.VisualStyle = Janus.Windows.UI.Tab.TabVisualStyle.VS2005
     '
     'tabJinkenhi
@@ -1648,13 +1648,13 @@ Partial Class frmPlugin
     Me.Label24.TabIndex = 0
     Me.Label24.Text = "1本当たり施工時間(TN)"
     '
-    'tabShowGeid
+    'tabShowGrid
     '
-    Me.tabShowGeid.Controls.Add(Me.UcGroupBox16)
-    Me.tabShowGeid.Location = New System.Drawing.Point(1, 20)
-    Me.tabShowGeid.Name = "tabShowGeid"
-    Me.tabShowGeid.Size = New System.Drawing.Size(540, 568)
-    Me.tabShowGeid.Text = "数量反映"
+    Me.tabShowGrid.Controls.Add(Me.UcGroupBox16)
+    Me.tabShowGrid.Location = New System.Drawing.Point(1, 20)
+    Me.tabShowGrid.Name = "tabShowGrid"
+    Me.tabShowGrid.Size = New System.Drawing.Size(540, 568)
+    Me.tabShowGrid.Text = "数量反映"
     '
     'UcGroupBox16
     '
@@ -2079,7 +2079,7 @@ Partial Class frmPlugin
     CType(Me.UcGroupBox4, System.ComponentModel.ISupportInitialize).EndInit()
     Me.UcGroupBox4.ResumeLayout(False)
     Me.UcGroupBox4.PerformLayout()
-    Me.tabShowGeid.ResumeLayout(False)
+    Me.tabShowGrid.ResumeLayout(False)
     CType(Me.UcGroupBox16, System.ComponentModel.ISupportInitialize).EndInit()
     Me.UcGroupBox16.ResumeLayout(False)
     CType(Me.grdSekoLineItem, System.ComponentModel.ISupportInitialize).EndInit()

@@ -29,7 +29,7 @@ Public Class JobTests
     <Fact>
     Public Sub Job2_NextAndBack_FollowThePages()
         Using wForm As frmPlugin = OpenForm()
-            Dim wPages = {wForm.tabJinkenhi, wForm.tabZairyohi, wForm.tabUntentanka, wForm.tabCalc, wForm.tabShowGeid}
+            Dim wPages = {wForm.tabJinkenhi, wForm.tabZairyohi, wForm.tabUntentanka, wForm.tabCalc, wForm.tabShowGrid}
             Dim wLabels = {wForm.lblStep1, wForm.lblStep2, wForm.lblStep3, wForm.lblStep4, wForm.lblStep5}
             For i As Integer = 0 To 4
                 If i > 0 Then wForm.btnNext.PerformClick()
