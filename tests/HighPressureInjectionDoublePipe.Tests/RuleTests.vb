@@ -1,7 +1,7 @@
 Imports DaikaHyoCalcPlugin
 Imports Xunit
 
-''' <summary>ジョブが頼る規則: 土質ごとの係数、TN と N、数量の式、登録の書式と復元、行の移動と削除。</summary>
+''' <summary>操作が頼る規則: 土質ごとの係数、TN と N、数量の式、登録の書式と復元、行の移動と削除。</summary>
 Public Class RuleTests
 
     <Fact>

@@ -1,11 +1,11 @@
 Imports DaikaHyoCalcPlugin
 Imports Xunit
 
-''' <summary>DESIGN.md の各ジョブを、ホストが開くのと同じく frmPlugin を通して確かめる。</summary>
-Public Class JobTests
+''' <summary>ホストが開くのと同じく frmPlugin を通して、ウィザードの各操作を確かめる。</summary>
+Public Class WizardTests
 
     <Fact>
-    Public Sub Job1_Open_ShowsLineItemsAndRestoresSavedValues()
+    Public Sub Open_ShowsLineItemsAndRestoresSavedValues()
         Dim wData As DataSet = SavedData("10", "1,1,2" & vbCrLf & "2,4,3" & vbCrLf, "1,13,2" & vbCrLf)
         Dim wSetting As New dstPluginSetting
         wSetting.SetMatch(PluginCompare.運転単価.超高圧ポンプ, "超高圧ポンプ 運転")
@@ -27,7 +27,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job2_NextAndBack_FollowThePages()
+    Public Sub NextAndBack_FollowThePages()
         Using wForm As frmPlugin = OpenForm()
             Dim wPages = {wForm.tabJinkenhi, wForm.tabZairyohi, wForm.tabUntentanka, wForm.tabCalc, wForm.tabShowGrid}
             Dim wLabels = {wForm.lblStep1, wForm.lblStep2, wForm.lblStep3, wForm.lblStep4, wForm.lblStep5}
@@ -47,7 +47,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job3_MatchedLineGetsTheCategorysQuantity_UnmatchedLinesStayAsTheyWere()
+    Public Sub MatchedLineGetsTheCategorysQuantity_UnmatchedLinesStayAsTheyWere()
         Dim wData As DataSet = LoadSample()
         For Each wLine As DataRow In wData.Tables("SekoLineItem").Rows
             wLine("Suryo") = 99
@@ -65,7 +65,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job4_SoilLayersT2_AddEditDelete()
+    Public Sub SoilLayersT2_AddEditDelete()
         Using wForm As frmPlugin = OpenForm()
             NextPages(wForm, 3)
             AddLayer(Of frmDoshitsuT2)(wForm.btnAddT2, 1, 2D)
@@ -90,7 +90,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job5_SoilLayersT3_AddEditDelete()
+    Public Sub SoilLayersT3_AddEditDelete()
         Using wForm As frmPlugin = OpenForm()
             NextPages(wForm, 3)
             AddLayer(Of frmDoshitsuT3)(wForm.btnAddT3, 13, 2D)
@@ -108,7 +108,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job6_OverburdenLengthL2_GivesT4ThenTNAndN()
+    Public Sub OverburdenLengthL2_GivesT4ThenTNAndN()
         Using wForm As frmPlugin = OpenForm()
             NextPages(wForm, 3)
             wForm.numL2.Text = "10"
@@ -117,7 +117,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job7_QuantitiesPage_WritesTheEightQuantities()
+    Public Sub QuantitiesPage_WritesTheEightQuantities()
         Using wForm As frmPlugin = OpenForm(SavedData("10", "", "1,13,2" & vbCrLf))
             ' TN = 25 + 60 + 20 = 105, 1 本当たり 105 / 6.7 / 60、積算数量 10、QN 3.56
             Dim wExpected = {(wForm.cmbSewayaku, "土木一般世話役", 2.61), (wForm.cmbTokushuSagyoin, "特殊作業員", 20.9),
@@ -135,7 +135,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job8_OK_SavesMatchesAndValues_AndOpeningAgainRestoresThem()
+    Public Sub OK_SavesMatchesAndValues_AndOpeningAgainRestoresThem()
         Dim wData As DataSet = LoadSample()
         Assert.Equal(DialogResult.OK, ShowAndDo(wData, Sub(f)
                                                        f.cmbSewayaku.SelectedItem = "土木一般世話役"
@@ -160,7 +160,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job9_Cancel_ClosesAndSavesNothing()
+    Public Sub Cancel_ClosesAndSavesNothing()
         Dim wData As DataSet = LoadSample()
         Assert.Equal(DialogResult.Cancel, ShowAndDo(wData, Sub(f)
                                                        f.cmbSewayaku.SelectedItem = "土木一般世話役"
